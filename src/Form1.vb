@@ -9,7 +9,8 @@ Public Class Form1
 
 
     Sub CheckForUpdates()
-        Dim request As HttpWebRequest = WebRequest.Create("https://www.portal.example/sw/VA-Suite/VA-Client/Update.txt?dl=1")
+        Dim server As String = If(Environment.GetEnvironmentVariable("VA_UPDATE_SERVER"), "https://www.portal.example/sw/VA-Suite/VA-Client/")
+        Dim request As HttpWebRequest = WebRequest.Create(server + "Update.txt?dl=1")
         Dim response As HttpWebResponse = request.GetResponse()
         Dim reader As IO.StreamReader = New IO.StreamReader(response.GetResponseStream())
 
@@ -19,7 +20,7 @@ Public Class Form1
             MsgBox("HI JANE!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :=D")
         Else
             MsgBox("UPDATE AVAILABLE JANE! Download Will Begin After You Close This Box. NOTE: ALL PCs Now Block .exe files by default. You must remember to Run Anyway or Open File if blocked by your Firewall and anti-virus software.  This is a SAFE file! :=D")
-            Process.Start("https://www.portal.example/sw/VA-Suite/VA-Client/VA-Client.exe?dl=1")
+            Process.Start(server + "VA-Client.exe?dl=1")
         End If
     End Sub
 
