@@ -1,11 +1,17 @@
 Imports System.Reflection
 
 Public Class PaneTests
+    Implements IDisposable
+
     Private ReadOnly form As Form1
 
     Public Sub New()
         Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
         form = New Form1()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
     End Sub
 
     Private Shared Sub Raise(control As Control, handler As String, e As EventArgs)
