@@ -11,10 +11,17 @@ Public Class Form1
     Sub CheckForUpdates()
         Dim server As String = If(Environment.GetEnvironmentVariable("VA_UPDATE_SERVER"), "https://www.portal.example/sw/VA-Suite/VA-Client/")
         Dim request As HttpWebRequest = WebRequest.Create(server + "Update.txt?dl=1")
-        Dim response As HttpWebResponse = request.GetResponse()
+        Dim response As HttpWebResponse
+        Try
+            response = request.GetResponse()
+        Catch e As WebException
+            Return
+        End Try
         Dim reader As IO.StreamReader = New IO.StreamReader(response.GetResponseStream())
 
-        Dim strState As String = reader.ReadToEnd()
+        Dim strState As String = reader.ReadToEnd().Trim()
+        reader.Close()
+        response.Close()
         Dim somethingtring As String = Application.ProductVersion
         If strState = somethingtring Then
             MsgBox("HI JANE!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :=D")

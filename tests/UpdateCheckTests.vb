@@ -48,7 +48,8 @@ Public Class UpdateCheckTests
         Dim server = CType(result.AsyncState, HttpListener)
         Dim context = server.EndGetContext(result)
         requested.Add(context.Request.RawUrl)
-        Dim body = Text.Encoding.ASCII.GetBytes(published)
+        If published Is Nothing Then context.Response.StatusCode = 404
+        Dim body = Text.Encoding.ASCII.GetBytes(If(published, "Not found"))
         context.Response.OutputStream.Write(body, 0, body.Length)
         context.Response.Close()
         server.BeginGetContext(AddressOf Answer, server)
@@ -68,5 +69,11 @@ Public Class UpdateCheckTests
         Assert.StartsWith("UPDATE AVAILABLE JANE! Download Will Begin After You Close This Box.", messages.Single())
         Dim opening = Assert.IsType(Of Win32Exception)(thrown.Single())
         Assert.Matches("Process\.Start \(System\.String [^\n]*\n\s*at [^\n]*Form1\.CheckForUpdates", opening.StackTrace)
+
+        ' The server answers with an error status: the window loads with no update message.
+        ShowWithPublished(Nothing)
+        Assert.Equal({"/Update.txt?dl=1"}, requested)
+        Assert.Empty(messages)
+        Assert.Empty(thrown)
     End Sub
 End Class
