@@ -19,11 +19,10 @@ Public Class Form1
         End Try
         Dim reader As IO.StreamReader = New IO.StreamReader(response.GetResponseStream())
 
-        Dim strState As String = reader.ReadToEnd().Trim()
+        Dim latestVersion As String = reader.ReadToEnd().Trim()
         reader.Close()
         response.Close()
-        Dim somethingtring As String = Application.ProductVersion
-        If strState = somethingtring Then
+        If latestVersion = Application.ProductVersion Then
             MsgBox("HI JANE!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :=D")
         Else
             MsgBox("UPDATE AVAILABLE JANE! Download Will Begin After You Close This Box. NOTE: ALL PCs Now Block .exe files by default. You must remember to Run Anyway or Open File if blocked by your Firewall and anti-virus software.  This is a SAFE file! :=D")
