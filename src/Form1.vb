@@ -60,10 +60,10 @@ Public Class Form1
     End Sub
 
     Private Sub goButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles goButton1.Click
-        Navigate(TextBoxAddress2.Text)
+        Navigate2(TextBoxAddress2.Text)
     End Sub
 
-    Private Sub Navigate(ByVal address As String)
+    Private Sub Navigate2(ByVal address As String)
         If String.IsNullOrEmpty(address) Then Return
         If address.Equals("about:blank") Then Return
         If Not address.StartsWith("http://") And Not address.StartsWith("https://") Then
@@ -79,7 +79,7 @@ Public Class Form1
 
     Private Sub TextBoxAddress2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxAddress2.KeyDown
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
-            Navigate(TextBoxAddress2.Text)
+            Navigate2(TextBoxAddress2.Text)
         End If
 
     End Sub
